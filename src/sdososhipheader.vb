@@ -8,7 +8,7 @@ Imports Solomon.Kernel.VBTools
 ''' Module members are shared, so every part of the assembly that touches these buffers or this
 ''' cursor sees the same instances for the life of the process.
 ''' </summary>
-Module sdososhipheader
+Public Module sdososhipheader
     ''' <summary>
     ''' Handle that SqlCursorEx receives in Init_SOShipHeader. It is a module field, so it starts at
     ''' zero. Any code that uses it must run after a call to Init with x_Cursor True.

@@ -4,7 +4,7 @@ Imports Solomon.Kernel
 ''' Module members are Shared. The buffers and the cursor handle exist once per program run, and any
 ''' code in the assembly can reach them.
 ''' </summary>
-Module sdoxsoshipheader
+Public Module sdoxsoshipheader
 #Region "xSOShipHeader"
     ''' <summary>
     ''' Declared at module level, so one cursor handle is shared by every caller in the assembly. It
